@@ -4,12 +4,13 @@ Imports System.Math
 Module Config
     ''' <summary>
     ''' Every path below is built from this value, so it must stay declared first. Module fields
-    ''' initialise top to bottom; if this line moved lower, DirGfx would become just "\gfx".
-    ''' GetDirectoryName returns no trailing separator, which is why the suffixes start with a
-    ''' backslash.
+    ''' initialise top to bottom; if this line moved lower, DirGfx would be built from Nothing
+    ''' and throw. CodeBase is a file:// URI, so its local path gives the exe's folder.
+    ''' GetDirectoryName returns no trailing separator, so names are joined to it with
+    ''' Path.Combine, which New Bitmap needs as it takes no backslashes on this system.
     ''' </summary>
-    Public DirProgram As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
-    Public DirGfx As String = DirProgram & "\gfx"
+    Public DirProgram As String = IO.Path.GetDirectoryName(New Uri(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
+    Public DirGfx As String = IO.Path.Combine(DirProgram, "gfx")
     Public LangFile As String = DirProgram & "\lang.txt"
     Public PathOutImm As String = "\"
     Public PathOutExe As String = "\"
@@ -85,18 +86,18 @@ Module Config
     ''' every member of Config unusable for the rest of the run. Each bitmap is one shared instance,
     ''' so disposing it anywhere breaks every form that draws it.
     ''' </summary>
-    Public Ok As Bitmap = New Bitmap(DirGfx & "\ok.bmp")
-    Public Ok_Push As Bitmap = New Bitmap(DirGfx & "\ok_push.bmp")
-    Public Save As Bitmap = New Bitmap(DirGfx & "\save.bmp")
-    Public Save_Push As Bitmap = New Bitmap(DirGfx & "\save_push.bmp")
-    Public Cancel As Bitmap = New Bitmap(DirGfx & "\cancel.bmp")
-    Public Cancel_Push As Bitmap = New Bitmap(DirGfx & "\cancel_push.bmp")
+    Public Ok As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "ok.bmp"))
+    Public Ok_Push As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "ok_push.bmp"))
+    Public Save As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "save.bmp"))
+    Public Save_Push As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "save_push.bmp"))
+    Public Cancel As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "cancel.bmp"))
+    Public Cancel_Push As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "cancel_push.bmp"))
     ''' <summary>
     ''' No field keeps the source bitmap, so the brush is the only handle to it.
     ''' </summary>
-    Public BackSet As TextureBrush = New TextureBrush(New Bitmap(DirGfx & "\BackSettings.bmp"))
-    Public Browse As Bitmap = New Bitmap(DirGfx & "\browse.bmp")
-    Public Delete As Bitmap = New Bitmap(DirGfx & "\delete.bmp")
+    Public BackSet As TextureBrush = New TextureBrush(New Bitmap(IO.Path.Combine(DirGfx, "BackSettings.bmp")))
+    Public Browse As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "browse.bmp"))
+    Public Delete As Bitmap = New Bitmap(IO.Path.Combine(DirGfx, "delete.bmp"))
     ''' <summary>
     ''' These texts are plain Public fields, not constants, so they can be replaced at run time.
     ''' Until then they hold the English text.

@@ -112,6 +112,7 @@ Partial Class FileDialog
         Me.Controls.Add(Me.txtFileName)
         Me.Controls.Add(Me.lvFiles)
         Me.Location = New System.Drawing.Point(0, 0)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Name = "FileDialog"
         Me.Text = "iFonz Search File"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

@@ -270,6 +270,7 @@ Partial Public Class Settings
             ' other value, the panel is shown at once.
             If Config.Animation = "Slide" Then
                 OpenMe = True
+                OpenMeX = Screen.PrimaryScreen.Bounds.Width
             Else
                 OpenMe = False
                 Me.pnlBackAll.Visible = True

@@ -1,6 +1,10 @@
 Partial Public Class Settings
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1823,6 +1827,7 @@ Partial Public Class Settings
         Me.Controls.Add(Me.pnlBackAll)
         Me.ForeColor = System.Drawing.Color.White
         Me.Location = New System.Drawing.Point(0, 0)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Name = "Settings"
         Me.Text = "iFonz Settings"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
