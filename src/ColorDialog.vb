@@ -65,7 +65,11 @@ Public Class ColorDialog
     End Sub
 
     Private Sub nudColor_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudRed.ValueChanged, nudGreen.ValueChanged, nudBlue.ValueChanged
-        pcbColor.BackColor = Color.FromArgb(nudRed.Value, nudGreen.Value, nudBlue.Value)
+        Try
+            pcbColor.BackColor = Color.FromArgb(nudRed.Value, nudGreen.Value, nudBlue.Value)
+        Catch ex As Exception
+            If Config.Debug Then Utils.WriteLog("Color Dialog nudColor_ValueChanged Error: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub ColorDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click

@@ -266,14 +266,14 @@ Public Class FileDialog
 
             If File.Exists(Filename) Then
                If MessageBox.Show(Config.Message_OverwriteFile, Config.Message_RequestConfirm, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.No Then
-                  ' Answering No keeps the dialog open.
-                  Exit Sub ' Prevent from overwriting
+                  ' Answering No keeps the dialog open, with no name chosen.
+                  Filename = String.Empty : Exit Sub ' Prevent from overwriting
                End If
             End If
 
             If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
             Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
-            Close()
+            tmrStat.Enabled = False : tmrStat.Dispose() : Close()
             Exit Sub
          End If
 
@@ -317,7 +317,7 @@ Public Class FileDialog
 
                If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
                Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
-               Close()
+               tmrStat.Enabled = False : tmrStat.Dispose() : Close()
             End If
          End If
       Catch ex As Exception

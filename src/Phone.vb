@@ -10,18 +10,22 @@ Module Phone
     ''' draws it on the form. The screens call it on every tick of their status timer.
     ''' </summary>
     Public Sub SetAndDrawTopIcons(ByVal Frm As Form)
-        Dim ResX As Integer = Screen.PrimaryScreen.Bounds.Width
-        If Not TopBarBMP Is Nothing Then TopBarBMP.Dispose()
-        TopBarBMP = New Bitmap(ResX, 18 * Config.Scala)
-        Using gr As Graphics = Graphics.FromImage(TopBarBMP)
-            gr.Clear(Config.ColorTopBar)
-            Dim Time As String = Now.ToString("HH:mm")
-            Dim sizeString As SizeF = gr.MeasureString(Time, Config.TopFont)
-            gr.DrawString(Time, Config.TopFont, New SolidBrush(Config.ColorTextTop), (ResX - sizeString.Width) / 2, (TopBarBMP.Height - sizeString.Height) / 2)
-        End Using
-        Using gr As Graphics = Frm.CreateGraphics
-            gr.DrawImage(TopBarBMP, 0, 0)
-        End Using
+        Try
+            Dim ResX As Integer = Screen.PrimaryScreen.Bounds.Width
+            If Not TopBarBMP Is Nothing Then TopBarBMP.Dispose()
+            TopBarBMP = New Bitmap(ResX, 18 * Config.Scala)
+            Using gr As Graphics = Graphics.FromImage(TopBarBMP)
+                gr.Clear(Config.ColorTopBar)
+                Dim Time As String = Now.ToString("HH:mm")
+                Dim sizeString As SizeF = gr.MeasureString(Time, Config.TopFont)
+                gr.DrawString(Time, Config.TopFont, New SolidBrush(Config.ColorTextTop), (ResX - sizeString.Width) / 2, (TopBarBMP.Height - sizeString.Height) / 2)
+            End Using
+            Using gr As Graphics = Frm.CreateGraphics
+                gr.DrawImage(TopBarBMP, 0, 0)
+            End Using
+        Catch ex As Exception
+            If Config.Debug Then Utils.WriteLog("Phone SetAndDrawTopIcons Error: " & ex.Message)
+        End Try
     End Sub
 
 End Module

@@ -14,6 +14,7 @@ Public MustInherit Class ScreenTest
     Private ReadOnly ShippedCfg As String = File.ReadAllText(CfgPath)
     ''' <summary>An error raised where a modal window is driven, thrown again once it has closed.</summary>
     Private Failure As Exception
+    Private ReadOnly Tickers As New List(Of Timer)
 
     ''' <summary>Opens the Settings screen on iFonz.cfg with the given Name=Value lines changed.</summary>
     Protected Function OpenScreen(ParamArray Changes() As String) As Settings
@@ -68,6 +69,7 @@ Public MustInherit Class ScreenTest
     ''' </summary>
     Protected Sub WhenOpen(ByVal Name As String, ByVal Act As Action(Of Form))
         Dim Ticker As New Timer With {.Interval = 100}
+        Tickers.Add(Ticker)
         AddHandler Ticker.Tick, _
             Sub()
                 Dim Frm As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name.Contains(Name) AndAlso f.Visible)
@@ -92,6 +94,7 @@ Public MustInherit Class ScreenTest
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Tickers.ForEach(Sub(t) t.Dispose())
         For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             Frm.Dispose()
         Next
