@@ -82,12 +82,13 @@ Public Class SettingsScreenTests
         Pump(700)
         Assert.NotSame(Bar, Phone.TopBarBMP)
         Assert.Equal(50, s.pnlBackAll.Height)
-        SystemSettings.ScreenOrientation = ScreenOrientation.Angle90
+        Dim Before As ScreenOrientation = SystemSettings.ScreenOrientation
+        SystemSettings.ScreenOrientation = If(Before = ScreenOrientation.Angle0, ScreenOrientation.Angle90, ScreenOrientation.Angle0)
         Try
             Pump(700)
             Assert.Equal(Screen.PrimaryScreen.Bounds.Height - Config.BackSet.Image.Height, s.pnlBackAll.Height)
         Finally
-            SystemSettings.ScreenOrientation = ScreenOrientation.Angle0
+            SystemSettings.ScreenOrientation = Before
         End Try
     End Sub
 
