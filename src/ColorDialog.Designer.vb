@@ -87,6 +87,7 @@ Partial Class ColorDialog
         Me.Text = "iFonz Pick Color"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
+        Me.ClientSize = Screen.PrimaryScreen.Bounds.Size
 
     End Sub
     Friend WithEvents lblRed As System.Windows.Forms.Label

@@ -105,7 +105,6 @@ Partial Class FileDialog
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(197, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(212, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(240, 320)
         Me.Controls.Add(Me.cmbPath)
@@ -117,6 +116,10 @@ Partial Class FileDialog
         Me.Text = "iFonz Search File"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
+        ' The screen size after ResumeLayout, so that the anchored controls follow it, and AutoScroll
+        ' after that: Mono anchors to the scrolled area, which still holds the designer's layout.
+        Me.ClientSize = Screen.PrimaryScreen.Bounds.Size
+        Me.AutoScroll = True
 
     End Sub
     Friend WithEvents lvFiles As System.Windows.Forms.ListView

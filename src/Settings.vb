@@ -1845,6 +1845,7 @@ Partial Public Class Settings
         Me.pnlTopTextOut.ResumeLayout(False)
         Me.pnlTopBarOut.ResumeLayout(False)
         Me.ResumeLayout(False)
+        Me.ClientSize = Screen.PrimaryScreen.Bounds.Size
 
     End Sub
 
