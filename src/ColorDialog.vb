@@ -27,11 +27,12 @@ Public Class ColorDialog
                 gr.Clear(BackColor)
                 gr.FillRectangle(Config.BackSet, 0, 0, ResX, Config.BackSet.Image.Height)
 
-                Dim f As New Font("Tahoma", 12, FontStyle.Bold)
-                Dim sizeString As SizeF = gr.MeasureString(Config.Title_PickColor, f)
-                Dim xTitle As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString.Width / 2 + (btnOk.X + btnOk.Width)
-                gr.DrawString(Config.Title_PickColor, f, New SolidBrush(Color.Black), xTitle, (50 * Config.Scala) - sizeString.Height)
-                gr.DrawString(Config.Title_PickColor, f, New SolidBrush(Color.White), xTitle, 51 * Config.Scala - sizeString.Height)
+                Using f As New Font("Tahoma", 12, FontStyle.Bold), Black As New SolidBrush(Color.Black), White As New SolidBrush(Color.White)
+                    Dim sizeString As SizeF = gr.MeasureString(Config.Title_PickColor, f)
+                    Dim xTitle As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString.Width / 2 + (btnOk.X + btnOk.Width)
+                    gr.DrawString(Config.Title_PickColor, f, Black, xTitle, (50 * Config.Scala) - sizeString.Height)
+                    gr.DrawString(Config.Title_PickColor, f, White, xTitle, 51 * Config.Scala - sizeString.Height)
+                End Using
 
                 btnOk.Paint(gr)
                 btnCancel.Paint(gr)
@@ -87,13 +88,15 @@ Public Class ColorDialog
 
     ''' <summary>Flashes the button, leaves the screenshot in BmpSettings2 and closes.</summary>
     Private Sub CloseWith(ByVal Btn As iFonzButton)
-        Btn.Pushed = True
-        OnPaint(New PaintEventArgs(CreateGraphics, Btn.ClientArea))
-        Btn.Pushed = False
-        OnPaint(New PaintEventArgs(CreateGraphics, Btn.ClientArea))
+        Using WindowGraphics As Graphics = CreateGraphics()
+            Btn.Pushed = True
+            OnPaint(New PaintEventArgs(WindowGraphics, Btn.ClientArea))
+            Btn.Pushed = False
+            OnPaint(New PaintEventArgs(WindowGraphics, Btn.ClientArea))
 
-        If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
-        Config.BmpSettings2 = Utils.GetScreenshot(CreateGraphics, ClientRectangle)
+            If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
+            Config.BmpSettings2 = Utils.GetScreenshot(WindowGraphics, ClientRectangle)
+        End Using
         tmrStat.Enabled = False : Close()
     End Sub
 

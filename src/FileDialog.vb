@@ -60,27 +60,27 @@ Public Class FileDialog
             gr.Clear(Color.FromArgb(197, 204, 212))
             gr.FillRectangle(Config.BackSet, 0, 0, ResX, Config.BackSet.Image.Height)
 
-            Dim f As New Font("Tahoma", 12, FontStyle.Bold)
-            Dim fr As New Font("Tahoma", 11, FontStyle.Bold)
+            Using f As New Font("Tahoma", 12, FontStyle.Bold), fr As New Font("Tahoma", 11, FontStyle.Bold), Black As New SolidBrush(Color.Black), White As New SolidBrush(Color.White)
 
-            Dim sizeString As SizeF = gr.MeasureString(Title1, f)
-            ' Centers the text in the gap between Ok's right edge and Cancel's left edge. With Ok
-            ' at 5, width 50, Cancel at 185, and text 80 wide: 130/2 - 40 + 55 = 80.
-            Dim xTitle As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString.Width / 2 + (btnOk.X + btnOk.Width)
-            If Title2 <> String.Empty Then
-               ' Black is drawn one Scala step above the white copy, which lands on top and leaves
-               ' a shadow.
-               gr.DrawString(Title1, f, New SolidBrush(Color.Black), xTitle, (39 * Config.Scala) - sizeString.Height)
-               gr.DrawString(Title1, f, New SolidBrush(Color.White), xTitle, 40 * Config.Scala - sizeString.Height)
+               Dim sizeString As SizeF = gr.MeasureString(Title1, f)
+               ' Centers the text in the gap between Ok's right edge and Cancel's left edge. With Ok
+               ' at 5, width 50, Cancel at 185, and text 80 wide: 130/2 - 40 + 55 = 80.
+               Dim xTitle As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString.Width / 2 + (btnOk.X + btnOk.Width)
+               If Title2 <> String.Empty Then
+                  ' Black is drawn one Scala step above the white copy, which lands on top and leaves
+                  ' a shadow.
+                  gr.DrawString(Title1, f, Black, xTitle, (39 * Config.Scala) - sizeString.Height)
+                  gr.DrawString(Title1, f, White, xTitle, 40 * Config.Scala - sizeString.Height)
 
-               Dim sizeString2 As SizeF = gr.MeasureString(Title2, fr)
-               Dim xTitle2 As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString2.Width / 2 + (btnOk.X + btnOk.Width)
-               gr.DrawString(Title2, fr, New SolidBrush(Color.Black), xTitle2, (59 * Config.Scala) - sizeString2.Height)
-               gr.DrawString(Title2, fr, New SolidBrush(Color.White), xTitle2, 60 * Config.Scala - sizeString2.Height)
-            Else
-               gr.DrawString(Title1, f, New SolidBrush(Color.Black), xTitle, (50 * Config.Scala) - sizeString.Height)
-               gr.DrawString(Title1, f, New SolidBrush(Color.White), xTitle, 51 * Config.Scala - sizeString.Height)
-            End If
+                  Dim sizeString2 As SizeF = gr.MeasureString(Title2, fr)
+                  Dim xTitle2 As Integer = (btnCancel.X - (btnOk.X + btnOk.Width)) / 2 - sizeString2.Width / 2 + (btnOk.X + btnOk.Width)
+                  gr.DrawString(Title2, fr, Black, xTitle2, (59 * Config.Scala) - sizeString2.Height)
+                  gr.DrawString(Title2, fr, White, xTitle2, 60 * Config.Scala - sizeString2.Height)
+               Else
+                  gr.DrawString(Title1, f, Black, xTitle, (50 * Config.Scala) - sizeString.Height)
+                  gr.DrawString(Title1, f, White, xTitle, 51 * Config.Scala - sizeString.Height)
+               End If
+            End Using
 
             btnOk.Paint(gr)
             btnCancel.Paint(gr)
@@ -101,7 +101,9 @@ Public Class FileDialog
       Try
          ' Paints at once through CreateGraphics so the pushed state is visible before it is
          ' reset.
-         OnPaint(New PaintEventArgs(CreateGraphics, Area))
+         Using WindowGraphics As Graphics = CreateGraphics()
+            OnPaint(New PaintEventArgs(WindowGraphics, Area))
+         End Using
       Catch ex As Exception
          If Config.Debug Then Utils.WriteLog("File Dialog Redraw Error: " & ex.Message)
       End Try
@@ -123,7 +125,9 @@ Public Class FileDialog
                End If
             Else
                If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
-               Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
+               Using WindowGraphics As Graphics = CreateGraphics(), Shot As Bitmap = Utils.GetScreenshot(WindowGraphics, ClientRectangle)
+                  Config.BmpSettings2 = New Bitmap(Shot)
+               End Using
                ' The timer is stopped before closing so no tick repaints the closing form.
                tmrStat.Enabled = False : tmrStat.Dispose() : Close() : Exit Sub
             End If
@@ -137,7 +141,9 @@ Public Class FileDialog
             Filename = String.Empty
 
             If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
-            Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
+            Using WindowGraphics As Graphics = CreateGraphics(), Shot As Bitmap = Utils.GetScreenshot(WindowGraphics, ClientRectangle)
+               Config.BmpSettings2 = New Bitmap(Shot)
+            End Using
             tmrStat.Enabled = False : tmrStat.Dispose() : Close() : Exit Sub
          End If
       Catch ex As Exception
@@ -248,11 +254,11 @@ Public Class FileDialog
 
             lv.Items.Add(li)
          Next
-
-         Cursor.Current = Cursors.Default
-         Cursor.Hide()
       Catch ex As Exception
          If Config.Debug Then Utils.WriteLog("File Dialog ListDirectory Error: " & ex.Message)
+      Finally
+         Cursor.Current = Cursors.Default
+         Cursor.Hide()
       End Try
    End Sub
 
@@ -272,7 +278,9 @@ Public Class FileDialog
             End If
 
             If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
-            Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
+            Using WindowGraphics As Graphics = CreateGraphics(), Shot As Bitmap = Utils.GetScreenshot(WindowGraphics, ClientRectangle)
+               Config.BmpSettings2 = New Bitmap(Shot)
+            End Using
             tmrStat.Enabled = False : tmrStat.Dispose() : Close()
             Exit Sub
          End If
@@ -316,7 +324,9 @@ Public Class FileDialog
                Filename = PathOut & txtFileName.Text
 
                If Not Config.BmpSettings2 Is Nothing Then Config.BmpSettings2.Dispose()
-               Config.BmpSettings2 = New Bitmap(Utils.GetScreenshot(CreateGraphics, ClientRectangle))
+               Using WindowGraphics As Graphics = CreateGraphics(), Shot As Bitmap = Utils.GetScreenshot(WindowGraphics, ClientRectangle)
+                  Config.BmpSettings2 = New Bitmap(Shot)
+               End Using
                tmrStat.Enabled = False : tmrStat.Dispose() : Close()
             End If
          End If

@@ -18,7 +18,9 @@ Module Phone
                 gr.Clear(Config.ColorTopBar)
                 Dim Time As String = Now.ToString("HH:mm")
                 Dim sizeString As SizeF = gr.MeasureString(Time, Config.TopFont)
-                gr.DrawString(Time, Config.TopFont, New SolidBrush(Config.ColorTextTop), (ResX - sizeString.Width) / 2, (TopBarBMP.Height - sizeString.Height) / 2)
+                Using TextBrush As New SolidBrush(Config.ColorTextTop)
+                    gr.DrawString(Time, Config.TopFont, TextBrush, (ResX - sizeString.Width) / 2, (TopBarBMP.Height - sizeString.Height) / 2)
+                End Using
             End Using
             Using gr As Graphics = Frm.CreateGraphics
                 gr.DrawImage(TopBarBMP, 0, 0)

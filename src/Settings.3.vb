@@ -187,29 +187,35 @@ Partial Public Class Settings
                     NumIcoBottom = Convert.ToInt32(nudNumIcoBottom.Value - 1)
                     TopBarSettings = chkTopBarSettings.Checked
 
-                    ' If the startup file write or delete throws, the catch below ends the handler
-                    ' after the fields above were already changed but before SaveSettings runs.
-                    Dim startupFolder As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Startup)
-                    If startupFolder = String.Empty Then startupFolder = Directory.CreateDirectory(IO.Path.Combine(DirProgram, "StartUp")).FullName
+                    ' If the startup file write or delete throws, its own catch logs it and the
+                    ' settings are still saved below.
+                    Try
+                        Dim startupFolder As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Startup)
+                        If startupFolder = String.Empty Then startupFolder = Directory.CreateDirectory(IO.Path.Combine(DirProgram, "StartUp")).FullName
 
-                    ' Windows start
-                    If WinStartup Then
-                        ' The shortcut is written as plain text and replaced on every save. Its
-                        ' name starts with "iFonz" so the Else branch removes it.
-                        Dim startWriter As StreamWriter = New StreamWriter(startupFolder & "\" & "iFonz.lnk")
-                        startWriter.WriteLine("32#" & Chr(34) & DirProgram & "\" & "iFonz.exe" & Chr(34) & Chr(34))
-                        startWriter.Flush()
-                        startWriter.Close()
-                        startWriter = Nothing
-                    Else
-                        ' Every file in the Startup folder whose name starts with "iFonz" is
-                        ' deleted, not only iFonz.lnk. The match is case-sensitive.
-                        For Each fi As FileInfo In New DirectoryInfo(startupFolder).GetFiles
-                            If fi.Name.StartsWith("iFonz") Then
-                                fi.Delete()
-                            End If
-                        Next
-                    End If
+                        ' Windows start
+                        If WinStartup Then
+                            ' The shortcut is written as plain text and replaced on every save: the
+                            ' length of the quoted target, "#", then the target. Its name starts with
+                            ' "iFonz" so the Else branch removes it.
+                            Dim startTarget As String = Chr(34) & DirProgram & "\" & "iFonz.exe" & Chr(34)
+                            Dim startWriter As StreamWriter = New StreamWriter(startupFolder & "\" & "iFonz.lnk")
+                            startWriter.WriteLine(startTarget.Length & "#" & startTarget)
+                            startWriter.Flush()
+                            startWriter.Close()
+                            startWriter = Nothing
+                        Else
+                            ' Every file in the Startup folder whose name starts with "iFonz" is
+                            ' deleted, not only iFonz.lnk. The match is case-sensitive.
+                            For Each fi As FileInfo In New DirectoryInfo(startupFolder).GetFiles
+                                If fi.Name.StartsWith("iFonz") Then
+                                    fi.Delete()
+                                End If
+                            Next
+                        End If
+                    Catch ex As Exception
+                        If Debug Then WriteLog("Settings Startup Shortcut Error: " & ex.Message)
+                    End Try
 
                     Cursor.Current = Cursors.WaitCursor
                     Cursor.Show()
@@ -227,7 +233,9 @@ Partial Public Class Settings
                         CloseMe = True
 
                         If Not BmpSettings Is Nothing Then BmpSettings.Dispose()
-                        BmpSettings = New Bitmap(GetScreenshot(Me.CreateGraphics(), Me.ClientRectangle))
+                        Using WindowGraphics As Graphics = Me.CreateGraphics(), Shot As Bitmap = GetScreenshot(WindowGraphics, Me.ClientRectangle)
+                            BmpSettings = New Bitmap(Shot)
+                        End Using
                         pnlBackAll.Visible = False
 
                         Me.Invalidate()
@@ -255,7 +263,9 @@ Partial Public Class Settings
                     CloseMe = True
 
                     If Not BmpSettings Is Nothing Then BmpSettings.Dispose()
-                    BmpSettings = New Bitmap(GetScreenshot(Me.CreateGraphics(), Me.ClientRectangle))
+                    Using WindowGraphics As Graphics = Me.CreateGraphics(), Shot As Bitmap = GetScreenshot(WindowGraphics, Me.ClientRectangle)
+                        BmpSettings = New Bitmap(Shot)
+                    End Using
                     pnlBackAll.Visible = False
 
                     Me.Invalidate()

@@ -51,7 +51,9 @@ Partial Public Class Settings
             ' now rather than at garbage collection.
             If Not Config.WindowsBack Is Nothing Then Config.WindowsBack.Dispose()
             ' Captures the form's client area as it is before the settings panel is shown.
-            Config.WindowsBack = New Bitmap(Utils.GetScreenshot(Me.CreateGraphics, Me.ClientRectangle))
+            Using WindowGraphics As Graphics = Me.CreateGraphics(), Shot As Bitmap = Utils.GetScreenshot(WindowGraphics, Me.ClientRectangle)
+                Config.WindowsBack = New Bitmap(Shot)
+            End Using
 
             ' Scala is the screen size relative to a 240 px base. The base is the width at 0/180
             ' degrees and the height at 90/270 degrees. A 480x640 portrait screen gives 480 / 240
@@ -386,10 +388,11 @@ Partial Public Class Settings
             ' ReDim Preserve keeps the existing entries up to the new length. Shrinking drops the
             ' last pages' counts.
             If i <> Me.NewNIcosPage.Length Then
+                Dim OldPages As Integer = Me.NewNIcosPage.Length
                 ReDim Preserve Me.NewNIcosPage(i - 1)
-                ' Every entry that holds 0 becomes 11, which shows as 12. That covers the new
-                ' slots from the ReDim and any existing page stored as 0.
-                For j = 0 To i - 1
+                ' The new slots from the ReDim hold 0 and become 11, which shows as 12. A page
+                ' already stored as 0 keeps its one icon.
+                For j = OldPages To i - 1
                     If Me.NewNIcosPage(j) = 0 Then Me.NewNIcosPage(j) = 11
                 Next
 

@@ -84,17 +84,18 @@ Partial Public Class Settings
                 Using g As Graphics = Graphics.FromImage(BmpSettings)
                     g.Clear(Color.FromArgb(197, 204, 212))
                     g.FillRectangle(BackSet, 0, 0, w, BackSet.Image.Height)
-                    Dim TitleFont As New Font("Tahoma", 13, FontStyle.Bold)
-                    Dim TitleSize As SizeF = g.MeasureString(Title_Settings, TitleFont)
-                    ' Centres the title in the gap between the right edge of btnSave and the left
-                    ' edge of btnCancel. For example, save at 5 with width 60 and cancel at 400
-                    ' give a gap of 335. With text 100 wide, X = 167.5 - 50 + 65, which is about
-                    ' 182.
-                    Dim TitleX As Integer = CInt((btnCancel.X - (btnSave.X + btnSave.Width)) / 2 - TitleSize.Width / 2 + (btnSave.X + btnSave.Width))
-                    g.DrawString(Title_Settings, TitleFont, New SolidBrush(Color.Black), TitleX, 50 * Scala - TitleSize.Height)
-                    ' The black copy sits one Scala step above the white one, so it shows as an
-                    ' edge behind the white title.
-                    g.DrawString(Title_Settings, TitleFont, New SolidBrush(Color.White), TitleX, 51 * Scala - TitleSize.Height)
+                    Using TitleFont As New Font("Tahoma", 13, FontStyle.Bold), BlackBrush As New SolidBrush(Color.Black), WhiteBrush As New SolidBrush(Color.White)
+                        Dim TitleSize As SizeF = g.MeasureString(Title_Settings, TitleFont)
+                        ' Centres the title in the gap between the right edge of btnSave and the left
+                        ' edge of btnCancel. For example, save at 5 with width 60 and cancel at 400
+                        ' give a gap of 335. With text 100 wide, X = 167.5 - 50 + 65, which is about
+                        ' 182.
+                        Dim TitleX As Integer = CInt((btnCancel.X - (btnSave.X + btnSave.Width)) / 2 - TitleSize.Width / 2 + (btnSave.X + btnSave.Width))
+                        g.DrawString(Title_Settings, TitleFont, BlackBrush, TitleX, 50 * Scala - TitleSize.Height)
+                        ' The black copy sits one Scala step above the white one, so it shows as an
+                        ' edge behind the white title.
+                        g.DrawString(Title_Settings, TitleFont, WhiteBrush, TitleX, 51 * Scala - TitleSize.Height)
+                    End Using
                     btnSave.Paint(g)
                     btnCancel.Paint(g)
                     ' The top bar is drawn last so it covers anything painted beneath it.
@@ -110,7 +111,9 @@ Partial Public Class Settings
         Try
             ' Paints at once on a fresh Graphics rather than waiting for a queued paint message,
             ' so a slide runs straight away.
-            OnPaint(New PaintEventArgs(Me.CreateGraphics, Area))
+            Using WindowGraphics As Graphics = Me.CreateGraphics
+                OnPaint(New PaintEventArgs(WindowGraphics, Area))
+            End Using
         Catch ex As Exception
             If Debug Then WriteLog("Settings Redraw Error: " & ex.Message)
         End Try

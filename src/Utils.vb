@@ -145,7 +145,9 @@ Module Utils
         Dim Slide As Boolean = Config.Animation = "Slide"
         If Slide Then
             If Not BmpSettings Is Nothing Then BmpSettings.Dispose()
-            BmpSettings = GetScreenshot(Frm.CreateGraphics, Frm.ClientRectangle)
+            Using FormGraphics As Graphics = Frm.CreateGraphics()
+                BmpSettings = GetScreenshot(FormGraphics, Frm.ClientRectangle)
+            End Using
             Dim Picture As New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
             Dlg.DrawToBitmap(Picture, New Rectangle(Point.Empty, Picture.Size))
             If Not BmpSettings2 Is Nothing Then BmpSettings2.Dispose()

@@ -55,8 +55,10 @@ Public Class DialogTests
         Dim s As Settings = OpenScreen()
         Config.PathOutWav = Root
         Dim Listed() As String = Nothing
+        Dim Ticker As Timer = Nothing
         WhenOpen("FileDialog", Sub(Dlg)
                                    Listed = Names(Dlg)
+                                   Ticker = GetType(FileDialog).GetField("_tmrStat", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dlg)
                                    Pick(Dlg, "d.wav")
                                    Raise(CType(Dlg, FileDialog).lvFiles, "OnItemActivate")
                                End Sub)
@@ -64,6 +66,7 @@ Public Class DialogTests
         ThrowFailure()
         Assert.Equal({"..", "sub", "d.wav"}, Listed)
         Assert.Equal(Root & "d.wav", s.txtStartSound.Text)
+        Assert.False(Ticker.Enabled)
         Raise(s.btnDelSound, "OnClick")
         Assert.Equal("", s.txtStartSound.Text)
     End Sub
