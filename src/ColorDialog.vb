@@ -11,7 +11,7 @@ Public Class ColorDialog
 
     Private WithEvents tmrStat As New Timer
 
-    Private PrevWidth As Integer = -1
+    Private PrevRotation As Integer = -1
 
     Protected Overrides Sub OnPaintBackground(ByVal e As System.Windows.Forms.PaintEventArgs)
     End Sub
@@ -103,9 +103,9 @@ Public Class ColorDialog
     Private Sub tmrStat_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStat.Tick
         Phone.SetAndDrawTopIcons(Me)
 
-        If PrevWidth <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
+        If PrevRotation <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
             btnCancel.SetPos(New Point(Screen.PrimaryScreen.Bounds.Width - Config.Cancel.Width - 5 * Config.Scala, 27 * Config.Scala))
-            PrevWidth = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
+            PrevRotation = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
         End If
 
         Invalidate()

@@ -35,7 +35,7 @@ Public Class FileDialog
 
    Private WithEvents tmrStat As New Timer
 
-   Private PrevWidth As Integer = -1
+   Private PrevRotation As Integer = -1
 
    ''' <summary>
    ''' OnPaint covers the whole screen from the buffer, so there is nothing to erase first.
@@ -406,10 +406,10 @@ Public Class FileDialog
    Private Sub tmrStat_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStat.Tick
       Phone.SetAndDrawTopIcons(Me)
 
-      ' PrevWidth starts at -1, so the first tick always places Cancel.
-      If PrevWidth <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
+      ' PrevRotation starts at -1, so the first tick always places Cancel.
+      If PrevRotation <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
          btnCancel.SetPos(New Point(Screen.PrimaryScreen.Bounds.Width - Config.Cancel.Width - 5 * Config.Scala, 27 * Config.Scala))
-         PrevWidth = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
+         PrevRotation = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
       End If
 
       ' Repaints everything every 500 ms to keep the top icons current.

@@ -9,7 +9,7 @@ Partial Public Class Settings
     Public OpenSetY, CloseSetY As Integer
 
 #Region "Paint"
-    Private PrevWidth As Integer
+    Private PrevRotation As Integer
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Try
             Dim w As Integer = Screen.PrimaryScreen.Bounds.Width
@@ -266,9 +266,8 @@ Partial Public Class Settings
 #Region "Status"
     Private Sub tmrStat_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStat.Tick
         SetAndDrawTopIcons(Me)
-        ' PrevWidth holds the last DisplayRotation value. The layout is rebuilt only when the
-        ' rotation changes, not on every tick.
-        If PrevWidth <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
+        ' The layout is rebuilt only when the rotation changes, not on every tick.
+        If PrevRotation <> Microsoft.WindowsMobile.Status.SystemState.DisplayRotation Then
             pnlBackAll.Height = Screen.PrimaryScreen.Bounds.Height - BackSet.Image.Height
             pnlBackAll.Top = BackSet.Image.Height
             SetPanels()
@@ -277,7 +276,7 @@ Partial Public Class Settings
                 ' The fold offsets depend on screen height, so they are reset for the new
                 ' orientation.
                 OpenSetY = Screen.PrimaryScreen.Bounds.Height : CloseSetY = 0
-                PrevWidth = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
+                PrevRotation = Microsoft.WindowsMobile.Status.SystemState.DisplayRotation
             End With
         End If
         ' The form is repainted on every tick so the status icons stay current.
