@@ -24,12 +24,11 @@ Partial Public Class Settings
     Friend WithEvents lblTopTransp As System.Windows.Forms.Label
     Friend WithEvents lblSelectPage As System.Windows.Forms.Label
     ''' <summary>
-    ''' Typed as NumericUpDown despite the txt prefix. Its Value is a Decimal, so code reading it as
-    ''' a page count must convert it.
+    ''' Its Value is a Decimal, so code reading it as a page count must convert it.
     ''' </summary>
-    Friend WithEvents txtNPages As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudNPages As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblTotlaNPages As System.Windows.Forms.Label
-    Friend WithEvents txtIcosPage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudIcosPage As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblIconsXPage As System.Windows.Forms.Label
     Friend WithEvents cmbPage As System.Windows.Forms.ComboBox
     Friend WithEvents btnIcosColor As System.Windows.Forms.Button
@@ -39,9 +38,9 @@ Partial Public Class Settings
     ''' Also a NumericUpDown whose Value is a Decimal, as is the width field below. Convert it
     ''' before using it as a pixel size.
     ''' </summary>
-    Friend WithEvents txtDimAltIco As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudDimAltIco As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblWidth As System.Windows.Forms.Label
-    Friend WithEvents txtDimLargIco As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudDimLargIco As System.Windows.Forms.NumericUpDown
     Friend WithEvents pnlBackColor As System.Windows.Forms.Panel
     Friend WithEvents lblAnimation As System.Windows.Forms.Label
     Friend WithEvents cmbAnimation As System.Windows.Forms.ComboBox

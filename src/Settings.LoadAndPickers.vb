@@ -8,7 +8,7 @@ Partial Public Class Settings
 
     ''' <summary>
     ''' Each entry is one page's icon count minus one, the same offset Config.NIcosPage uses.
-    ''' txtIcosPage shows entry + 1 and stores value - 1, so a stored 11 appears as 12.
+    ''' nudIcosPage shows entry + 1 and stores value - 1, so a stored 11 appears as 12.
     ''' </summary>
     Private NewNIcosPage() As Integer
     Private btnSave As iFonzButton
@@ -145,7 +145,7 @@ Partial Public Class Settings
 
             ' The maximums must be set before the values below are assigned. A NumericUpDown
             ' throws when Value is outside Minimum..Maximum.
-            Me.txtIcosPage.Maximum = Config.MaxIcos
+            Me.nudIcosPage.Maximum = Config.MaxIcos
             Me.nudNumIcoBottom.Maximum = Config.MaxBottomIcos
             ' pnlBackAll fills the screen below the header image.
             Me.pnlBackAll.Height = DimHome - Config.BackSet.Image.Height
@@ -198,8 +198,8 @@ Partial Public Class Settings
             Me.btnVarOptions.Width = btnVarOptions.Image.Width
 
 
-            txtDimAltIco.Value = Config.DimAltIco
-            txtDimLargIco.Value = Config.DimLargIco
+            nudDimAltIco.Value = Config.DimAltIco
+            nudDimLargIco.Value = Config.DimLargIco
 
             txtWallP.Text = Config.PathWallP
             txtWallL.Text = Config.PathWallL
@@ -216,13 +216,13 @@ Partial Public Class Settings
             tbTopBarTransp.Value = Config.TopBarTransp
             tbBottomBarTransp.Value = Config.BottomBarTransp
 
-            ' Assigning the page count raises txtNPages_ValueChanged when the value differs. That
-            ' fills cmbPage with 1..NPages and disables txtIcosPage, so the next line's assignment
+            ' Assigning the page count raises nudNPages_ValueChanged when the value differs. That
+            ' fills cmbPage with 1..NPages and disables nudIcosPage, so the next line's assignment
             ' writes nothing back.
-            txtNPages.Value = Config.NPages
+            nudNPages.Value = Config.NPages
             Me.NewNIcosPage = Config.NIcosPage
             ' Shows page 1's count with the +1 offset. Stored 11 shows as 12.
-            txtIcosPage.Value = Config.NIcosPage(0) + 1
+            nudIcosPage.Value = Config.NIcosPage(0) + 1
 
             cmbAnimation.Text = Config.Animation
             chkFadeSlides.Checked = Config.FadeSlides
@@ -368,22 +368,22 @@ Partial Public Class Settings
 
 #Region "Icons"
 
-    Private Sub txtNPages_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtNPages.ValueChanged
+    Private Sub nudNPages_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudNPages.ValueChanged
         Try
             Dim i, j As Integer
 
             ' Page numbers in cmbPage are 1-based, matching what the user sees.
-            i = Integer.Parse(Me.txtNPages.Value)
+            i = Integer.Parse(Me.nudNPages.Value)
             cmbPage.Items.Clear()
             For j = 1 To i
                 cmbPage.Items.Add(j)
             Next
 
-            ' txtIcosPage stays disabled until a page is picked in cmbPage. While it is disabled,
+            ' nudIcosPage stays disabled until a page is picked in cmbPage. While it is disabled,
             ' its ValueChanged handler writes nothing, so setting its value from code cannot
             ' overwrite an entry. Rebuilding the list above also clears the selection, so the user
             ' must pick a page again.
-            txtIcosPage.Enabled = False
+            nudIcosPage.Enabled = False
 
             ' ReDim Preserve keeps the existing entries up to the new length. Shrinking drops the
             ' last pages' counts.
@@ -399,40 +399,40 @@ Partial Public Class Settings
             End If
 
         Catch ex As Exception
-            If Config.Debug = True Then Utils.WriteLog("Settings txtNPages_ValueChanged Error: " & ex.Message)
+            If Config.Debug = True Then Utils.WriteLog("Settings nudNPages_ValueChanged Error: " & ex.Message)
         End Try
     End Sub
 
     Private Sub cmbPage_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbPage.SelectedIndexChanged
         Try
             Dim i As Integer = Integer.Parse(Me.cmbPage.Text)
-            txtIcosPage.Enabled = True
+            nudIcosPage.Enabled = True
             ' A page beyond the array shows the default of 12 and returns before reading an entry.
             If i > Me.NewNIcosPage.Length Then
-                txtIcosPage.Value = 12
+                nudIcosPage.Value = 12
                 Exit Sub
             End If
             ' The stored entry is zero-based by page and minus one in value. Page 2 storing 7
             ' shows 8.
-            Me.txtIcosPage.Value = Me.NewNIcosPage(i - 1) + 1
+            Me.nudIcosPage.Value = Me.NewNIcosPage(i - 1) + 1
         Catch ex As Exception
             If Config.Debug = True Then Utils.WriteLog("Settings cmbPage_SelectedIndexChanged Error: " & ex.Message)
         End Try
     End Sub
-    Private Sub txtIcosPage_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtIcosPage.ValueChanged
+    Private Sub nudIcosPage_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudIcosPage.ValueChanged
         Try
             ' This is the only guard against writes from code. Anything that sets
-            ' txtIcosPage.Value while it is enabled stores that value into the selected page's
+            ' nudIcosPage.Value while it is enabled stores that value into the selected page's
             ' entry.
-            If txtIcosPage.Enabled = True Then
+            If nudIcosPage.Enabled = True Then
                 ' With no page selected, page 1 is used. IIf evaluates both branches before
                 ' choosing one.
                 Dim i As Integer = Integer.Parse(IIf(Me.cmbPage.Text <> String.Empty, Me.cmbPage.Text, 1))
-                Me.NewNIcosPage(i - 1) = Integer.Parse(Me.txtIcosPage.Value) - 1
+                Me.NewNIcosPage(i - 1) = Integer.Parse(Me.nudIcosPage.Value) - 1
 
             End If
         Catch ex As Exception
-            If Config.Debug = True Then Utils.WriteLog("Settings txtIcosPage_ValueChanged Error: " & ex.Message)
+            If Config.Debug = True Then Utils.WriteLog("Settings nudIcosPage_ValueChanged Error: " & ex.Message)
         End Try
     End Sub
 

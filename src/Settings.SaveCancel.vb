@@ -143,8 +143,8 @@ Partial Public Class Settings
                 If (MessageBox.Show(Message_ConfirmSave, Message_RequestConfirm, MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
                                                   MessageBoxDefaultButton.Button1) = DialogResult.Yes) Then
 
-                    DimAltIco = Convert.ToInt32(txtDimAltIco.Value)
-                    DimLargIco = Convert.ToInt32(txtDimLargIco.Value)
+                    DimAltIco = Convert.ToInt32(nudDimAltIco.Value)
+                    DimLargIco = Convert.ToInt32(nudDimLargIco.Value)
                     BackCol = pcbBackColor.BackColor
                     PathWallP = txtWallP.Text
                     PathWallL = txtWallL.Text
@@ -159,7 +159,7 @@ Partial Public Class Settings
                     ShadowNameIcos = pcbIcosShadowColor.BackColor
                     TopBarTransp = tbTopBarTransp.Value
                     BottomBarTransp = tbBottomBarTransp.Value
-                    NPages = Convert.ToInt32(txtNPages.Value)
+                    NPages = Convert.ToInt32(nudNPages.Value)
                     NIcosPage = NewNIcosPage
                     Animation = cmbAnimation.Text
                     ShowNameIcos = chkShowIcoNames.Checked

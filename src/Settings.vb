@@ -13,9 +13,9 @@ Partial Public Class Settings
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Settings))
         Me.cmbPage = New System.Windows.Forms.ComboBox
         Me.lblIconsXPage = New System.Windows.Forms.Label
-        Me.txtIcosPage = New System.Windows.Forms.NumericUpDown
+        Me.nudIcosPage = New System.Windows.Forms.NumericUpDown
         Me.lblSelectPage = New System.Windows.Forms.Label
-        Me.txtNPages = New System.Windows.Forms.NumericUpDown
+        Me.nudNPages = New System.Windows.Forms.NumericUpDown
         Me.lblTotlaNPages = New System.Windows.Forms.Label
         Me.lblAnimation = New System.Windows.Forms.Label
         Me.cmbAnimation = New System.Windows.Forms.ComboBox
@@ -29,9 +29,9 @@ Partial Public Class Settings
         Me.btnTopTextCol = New System.Windows.Forms.Button
         Me.btnTopBarCol = New System.Windows.Forms.Button
         Me.lblHeight = New System.Windows.Forms.Label
-        Me.txtDimAltIco = New System.Windows.Forms.NumericUpDown
+        Me.nudDimAltIco = New System.Windows.Forms.NumericUpDown
         Me.lblWidth = New System.Windows.Forms.Label
-        Me.txtDimLargIco = New System.Windows.Forms.NumericUpDown
+        Me.nudDimLargIco = New System.Windows.Forms.NumericUpDown
         Me.btnIcosColor = New System.Windows.Forms.Button
         Me.pnlBackColor = New System.Windows.Forms.Panel
         Me.pcbBackColor = New System.Windows.Forms.PictureBox
@@ -204,19 +204,19 @@ Partial Public Class Settings
         Me.lblIconsXPage.Size = New System.Drawing.Size(158, 19)
         Me.lblIconsXPage.Text = "N° icons x page selected"
         '
-        'txtIcosPage
+        'nudIcosPage
         '
-        Me.txtIcosPage.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtIcosPage.BackColor = System.Drawing.Color.White
-        Me.txtIcosPage.Enabled = False
-        Me.txtIcosPage.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.txtIcosPage.Location = New System.Drawing.Point(167, 92)
-        Me.txtIcosPage.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
-        Me.txtIcosPage.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.txtIcosPage.Name = "txtIcosPage"
-        Me.txtIcosPage.Size = New System.Drawing.Size(47, 22)
-        Me.txtIcosPage.TabIndex = 2
-        Me.txtIcosPage.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudIcosPage.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.nudIcosPage.BackColor = System.Drawing.Color.White
+        Me.nudIcosPage.Enabled = False
+        Me.nudIcosPage.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.nudIcosPage.Location = New System.Drawing.Point(167, 92)
+        Me.nudIcosPage.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
+        Me.nudIcosPage.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudIcosPage.Name = "nudIcosPage"
+        Me.nudIcosPage.Size = New System.Drawing.Size(47, 22)
+        Me.nudIcosPage.TabIndex = 2
+        Me.nudIcosPage.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblSelectPage
         '
@@ -227,18 +227,18 @@ Partial Public Class Settings
         Me.lblSelectPage.Size = New System.Drawing.Size(157, 20)
         Me.lblSelectPage.Text = "Select page"
         '
-        'txtNPages
+        'nudNPages
         '
-        Me.txtNPages.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtNPages.BackColor = System.Drawing.Color.White
-        Me.txtNPages.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.txtNPages.Location = New System.Drawing.Point(167, 28)
-        Me.txtNPages.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
-        Me.txtNPages.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.txtNPages.Name = "txtNPages"
-        Me.txtNPages.Size = New System.Drawing.Size(47, 22)
-        Me.txtNPages.TabIndex = 0
-        Me.txtNPages.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudNPages.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.nudNPages.BackColor = System.Drawing.Color.White
+        Me.nudNPages.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.nudNPages.Location = New System.Drawing.Point(167, 28)
+        Me.nudNPages.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.nudNPages.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudNPages.Name = "nudNPages"
+        Me.nudNPages.Size = New System.Drawing.Size(47, 22)
+        Me.nudNPages.TabIndex = 0
+        Me.nudNPages.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblTotlaNPages
         '
@@ -372,19 +372,19 @@ Partial Public Class Settings
         Me.lblHeight.Size = New System.Drawing.Size(48, 20)
         Me.lblHeight.Text = "Height"
         '
-        'txtDimAltIco
+        'nudDimAltIco
         '
-        Me.txtDimAltIco.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtDimAltIco.BackColor = System.Drawing.Color.White
-        Me.txtDimAltIco.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.txtDimAltIco.Increment = New Decimal(New Integer() {2, 0, 0, 0})
-        Me.txtDimAltIco.Location = New System.Drawing.Point(159, 28)
-        Me.txtDimAltIco.Maximum = New Decimal(New Integer() {128, 0, 0, 0})
-        Me.txtDimAltIco.Minimum = New Decimal(New Integer() {36, 0, 0, 0})
-        Me.txtDimAltIco.Name = "txtDimAltIco"
-        Me.txtDimAltIco.Size = New System.Drawing.Size(55, 22)
-        Me.txtDimAltIco.TabIndex = 1
-        Me.txtDimAltIco.Value = New Decimal(New Integer() {128, 0, 0, 0})
+        Me.nudDimAltIco.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.nudDimAltIco.BackColor = System.Drawing.Color.White
+        Me.nudDimAltIco.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.nudDimAltIco.Increment = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.nudDimAltIco.Location = New System.Drawing.Point(159, 28)
+        Me.nudDimAltIco.Maximum = New Decimal(New Integer() {128, 0, 0, 0})
+        Me.nudDimAltIco.Minimum = New Decimal(New Integer() {36, 0, 0, 0})
+        Me.nudDimAltIco.Name = "nudDimAltIco"
+        Me.nudDimAltIco.Size = New System.Drawing.Size(55, 22)
+        Me.nudDimAltIco.TabIndex = 1
+        Me.nudDimAltIco.Value = New Decimal(New Integer() {128, 0, 0, 0})
         '
         'lblWidth
         '
@@ -395,18 +395,18 @@ Partial Public Class Settings
         Me.lblWidth.Size = New System.Drawing.Size(42, 20)
         Me.lblWidth.Text = "Width"
         '
-        'txtDimLargIco
+        'nudDimLargIco
         '
-        Me.txtDimLargIco.BackColor = System.Drawing.Color.White
-        Me.txtDimLargIco.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.txtDimLargIco.Increment = New Decimal(New Integer() {2, 0, 0, 0})
-        Me.txtDimLargIco.Location = New System.Drawing.Point(47, 28)
-        Me.txtDimLargIco.Maximum = New Decimal(New Integer() {128, 0, 0, 0})
-        Me.txtDimLargIco.Minimum = New Decimal(New Integer() {36, 0, 0, 0})
-        Me.txtDimLargIco.Name = "txtDimLargIco"
-        Me.txtDimLargIco.Size = New System.Drawing.Size(55, 22)
-        Me.txtDimLargIco.TabIndex = 0
-        Me.txtDimLargIco.Value = New Decimal(New Integer() {128, 0, 0, 0})
+        Me.nudDimLargIco.BackColor = System.Drawing.Color.White
+        Me.nudDimLargIco.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.nudDimLargIco.Increment = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.nudDimLargIco.Location = New System.Drawing.Point(47, 28)
+        Me.nudDimLargIco.Maximum = New Decimal(New Integer() {128, 0, 0, 0})
+        Me.nudDimLargIco.Minimum = New Decimal(New Integer() {36, 0, 0, 0})
+        Me.nudDimLargIco.Name = "nudDimLargIco"
+        Me.nudDimLargIco.Size = New System.Drawing.Size(55, 22)
+        Me.nudDimLargIco.TabIndex = 0
+        Me.nudDimLargIco.Value = New Decimal(New Integer() {128, 0, 0, 0})
         '
         'btnIcosColor
         '
@@ -1254,11 +1254,11 @@ Partial Public Class Settings
         Me.pnlPages.Controls.Add(Me.PictureBox37)
         Me.pnlPages.Controls.Add(Me.lblSelectPage)
         Me.pnlPages.Controls.Add(Me.PictureBox38)
-        Me.pnlPages.Controls.Add(Me.txtIcosPage)
+        Me.pnlPages.Controls.Add(Me.nudIcosPage)
         Me.pnlPages.Controls.Add(Me.PictureBox39)
         Me.pnlPages.Controls.Add(Me.lblTotlaNPages)
         Me.pnlPages.Controls.Add(Me.PictureBox40)
-        Me.pnlPages.Controls.Add(Me.txtNPages)
+        Me.pnlPages.Controls.Add(Me.nudNPages)
         Me.pnlPages.Controls.Add(Me.PictureBox41)
         Me.pnlPages.Controls.Add(Me.PictureBox42)
         Me.pnlPages.Controls.Add(Me.PictureBox43)
@@ -1386,13 +1386,13 @@ Partial Public Class Settings
         Me.pnlIcons.Controls.Add(Me.PictureBox30)
         Me.pnlIcons.Controls.Add(Me.lblHeight)
         Me.pnlIcons.Controls.Add(Me.PictureBox31)
-        Me.pnlIcons.Controls.Add(Me.txtDimAltIco)
+        Me.pnlIcons.Controls.Add(Me.nudDimAltIco)
         Me.pnlIcons.Controls.Add(Me.PictureBox32)
         Me.pnlIcons.Controls.Add(Me.pnlIconTextOut)
         Me.pnlIcons.Controls.Add(Me.lblIcons)
         Me.pnlIcons.Controls.Add(Me.lblWidth)
         Me.pnlIcons.Controls.Add(Me.btnIcosColor)
-        Me.pnlIcons.Controls.Add(Me.txtDimLargIco)
+        Me.pnlIcons.Controls.Add(Me.nudDimLargIco)
         Me.pnlIcons.Location = New System.Drawing.Point(3, 320)
         Me.pnlIcons.Name = "pnlIcons"
         Me.pnlIcons.Size = New System.Drawing.Size(221, 272)

@@ -15,7 +15,7 @@ Public Class SaveCancelTests
     <Fact>
     Public Sub SaveWritesEveryValueTheShortcutAndTheRegistryAndCloses()
         Dim s As Settings = OpenScreen()
-        s.txtDimLargIco.Value = 100
+        s.nudDimLargIco.Value = 100
         s.pcbIcosShadowColor.BackColor = Color.FromArgb(1, 2, 3)
         s.nudNumIcoBottom.Value = 6
         s.chkWinStartup.Checked = True
@@ -30,7 +30,7 @@ Public Class SaveCancelTests
         Assert.Contains("iFonz.exe", File.ReadAllText(Path.Combine(StartUp, "iFonz.lnk")))
 
         s = OpenScreen()
-        Assert.Equal(100D, s.txtDimLargIco.Value)
+        Assert.Equal(100D, s.nudDimLargIco.Value)
         s.chkWinStartup.Checked = False
         SaveAnswering(s, DialogResult.Yes)
         Assert.False(File.Exists(Path.Combine(StartUp, "iFonz.lnk")))
@@ -39,7 +39,7 @@ Public Class SaveCancelTests
     <Fact>
     Public Sub SaveStopsOnAMissingFileAndOnNo()
         Dim s As Settings = OpenScreen()
-        s.txtDimLargIco.Value = 100
+        s.nudDimLargIco.Value = 100
         s.txtStartSound.Text = Path.Combine(DirProgram, "missing.wav")
         Dim Caption As String = Nothing
         WhenOpen("MessageBox", Sub(Box)
@@ -59,7 +59,7 @@ Public Class SaveCancelTests
     Public Sub CancelSavesNothingAndSetsSettingsSavedFalse()
         Dim s As Settings = OpenScreen()
         Dim Before As String = File.ReadAllText(CfgPath)
-        s.txtDimLargIco.Value = 100
+        s.nudDimLargIco.Value = 100
         TapCancel(s)
         Assert.True(s.IsDisposed)
         Assert.Equal(Before, File.ReadAllText(CfgPath))

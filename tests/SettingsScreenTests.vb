@@ -7,7 +7,7 @@ Public Class SettingsScreenTests
     <Fact>
     Public Sub StartFillsTheControlsFromTheCfgWithTheGroupsCollapsed()
         Dim s As Settings = OpenScreen("DimAltIco=60", "NumIcoBottom=2", "ColorTopBar=10,20,30", "PathWallP=\x.jpg")
-        Assert.Equal(60D, s.txtDimAltIco.Value)
+        Assert.Equal(60D, s.nudDimAltIco.Value)
         Assert.Equal(3D, s.nudNumIcoBottom.Value)
         Assert.Equal(Color.FromArgb(10, 20, 30).ToArgb(), s.pcbTopBarCol.BackColor.ToArgb())
         Assert.Equal("\x.jpg", s.txtWallP.Text)
@@ -52,13 +52,13 @@ Public Class SettingsScreenTests
     <Fact>
     Public Sub PagesKeepAnIconCountForEachPageStoredMinusOne()
         Dim s As Settings = OpenScreen("NPages=2", "NIcosPage=11,7")
-        s.txtNPages.Value = 3
+        s.nudNPages.Value = 3
         Assert.Equal({"1", "2", "3"}, s.cmbPage.Items.Cast(Of Object).Select(Function(i) i.ToString()))
         s.cmbPage.SelectedIndex = 1
-        Assert.Equal(8D, s.txtIcosPage.Value)
-        s.txtIcosPage.Value = 20
+        Assert.Equal(8D, s.nudIcosPage.Value)
+        s.nudIcosPage.Value = 20
         s.cmbPage.SelectedIndex = 2
-        Assert.Equal(12D, s.txtIcosPage.Value)
+        Assert.Equal(12D, s.nudIcosPage.Value)
         Assert.Equal({11, 19, 11}, GetType(Settings).GetField("NewNIcosPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s))
     End Sub
 
@@ -99,12 +99,12 @@ Public Class SettingsScreenTests
         File.WriteAllText(Path.Combine(DirProgram, "Debuco"), "")
         Dim s As Settings = OpenScreen()
         s.cmbPage.Text = "not a page"
-        s.txtIcosPage.Enabled = True
-        s.txtIcosPage.Value = 5
+        s.nudIcosPage.Enabled = True
+        s.nudIcosPage.Value = 5
         Dim Text As String = File.ReadAllText(Log)
         Assert.DoesNotContain("old session", Text)
         Assert.Contains("Start Debug iFonz Settings", Text)
-        Assert.Contains("Settings txtIcosPage_ValueChanged Error", Text)
+        Assert.Contains("Settings nudIcosPage_ValueChanged Error", Text)
     End Sub
 
     <Fact>
