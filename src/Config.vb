@@ -1,6 +1,3 @@
-Imports System.Runtime.InteropServices
-Imports System.Math
-
 Module Config
     ''' <summary>
     ''' Every path below is built from this value, so it must stay declared first. Module fields

@@ -164,7 +164,7 @@ Public Class FileDialog
          cmbPath.Items.Clear()
          ' "\Windows\Start Menu\" splits to "", "Windows", "Start Menu", "", giving the items "\",
          ' " Windows", "  Start Menu"; each item is indented by its depth.
-         Dim path() As String = PathOut.Split(CChar("\"))
+         Dim path() As String = PathOut.Split("\"c)
          cmbPath.Items.Add("\")
          For i As Integer = 1 To path.Length - 1
             If Not path(i) Is String.Empty Then
@@ -212,7 +212,7 @@ Public Class FileDialog
          Next
 
          If Exts <> String.Empty Then
-            For Each Estensione As String In Exts.Split(CChar("|"))
+            For Each Estensione As String In Exts.Split("|"c)
                Dim sysinfo2 As FileInfo
                For Each sysinfo2 In di.GetFiles(Estensione)
                   F.Add(sysinfo2.FullName, sysinfo2.Name)
@@ -264,8 +264,6 @@ Public Class FileDialog
 
    Private Sub lvFiles_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvFiles.ItemActivate
       Try
-         Dim ResX As Integer = Screen.PrimaryScreen.Bounds.Width
-
          ' In save mode a typed name takes priority over the focused item.
          If Save AndAlso txtFileName.Text <> String.Empty Then
             Filename = PathOut & txtFileName.Text
@@ -294,7 +292,7 @@ Public Class FileDialog
                PathOut = PathOut.Substring(0, PathOut.LastIndexOf("\") + 1)
 
                cmbPath.Items.Clear()
-               Dim path() As String = PathOut.Split(CChar("\"))
+               Dim path() As String = PathOut.Split("\"c)
                cmbPath.Items.Add("\")
                For i As Integer = 1 To path.Length - 1
                   If Not path(i) Is String.Empty Then
@@ -309,7 +307,7 @@ Public Class FileDialog
                PathOut = PathOut & lvFiles.FocusedItem.Text & "\"
 
                cmbPath.Items.Clear()
-               Dim path() As String = PathOut.Split(CChar("\"))
+               Dim path() As String = PathOut.Split("\"c)
                cmbPath.Items.Add("\")
                For i As Integer = 1 To path.Length - 1
                   If Not path(i) Is String.Empty Then

@@ -1,6 +1,4 @@
-Imports Microsoft.WindowsMobile.Status
 Imports Microsoft.WindowsCE.Forms
-Imports System.Threading
 Imports System.IO
 
 Partial Public Class Settings
@@ -141,14 +139,13 @@ Partial Public Class Settings
 
 
             ReDim Me.NewNIcosPage(Config.NIcosPage.Length - 1)
-            Dim DimHome As Integer = Screen.PrimaryScreen.Bounds.Height
 
             ' The maximums must be set before the values below are assigned. A NumericUpDown
             ' throws when Value is outside Minimum..Maximum.
             Me.nudIcosPage.Maximum = Config.MaxIcos
             Me.nudNumIcoBottom.Maximum = Config.MaxBottomIcos
             ' pnlBackAll fills the screen below the header image.
-            Me.pnlBackAll.Height = DimHome - Config.BackSet.Image.Height
+            Me.pnlBackAll.Height = Screen.PrimaryScreen.Bounds.Height - Config.BackSet.Image.Height
             Me.pnlBackAll.Top = Config.BackSet.Image.Height
 
             ' These are the designer heights of the expanded panels. They must be read before the

@@ -1,8 +1,6 @@
 Imports System.Drawing
 Imports System.Windows.Forms
 Imports System.IO
-Imports Microsoft.Win32
-Imports System.Environment
 
 
 Partial Public Class Settings
@@ -203,7 +201,6 @@ Partial Public Class Settings
                             startWriter.WriteLine(startTarget.Length & "#" & startTarget)
                             startWriter.Flush()
                             startWriter.Close()
-                            startWriter = Nothing
                         Else
                             ' Every file in the Startup folder whose name starts with "iFonz" is
                             ' deleted, not only iFonz.lnk. The match is case-sensitive.
