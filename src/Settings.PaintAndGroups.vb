@@ -120,10 +120,7 @@ Partial Public Class Settings
     End Sub
 #End Region
 
-#Region "Components"
-#End Region
-
-#Region "Button save"
+#Region "Options"
     Private Sub btnDelP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelP.Click
         Try
             txtWallP.Text = String.Empty
