@@ -19,9 +19,6 @@ Module Config
 
     'Impostazioni generali
     Public Scala As Byte
-    ''' <summary>
-    ''' No initialiser, so this is Nothing until assigned.
-    ''' </summary>
     Public TopFont As Drawing.Font
     Public Debug As Boolean
     Public PathWallP As String
@@ -38,9 +35,6 @@ Module Config
     Public FadeInOut As Boolean
     Public FadeSlides As Boolean
     Public NPages As Integer
-    ''' <summary>
-    ''' Nothing until an array is assigned; indexing it earlier throws NullReferenceException.
-    ''' </summary>
     Public NIcosPage As Integer()
     Public ViewWelcome As Boolean
     Public Animation As String
@@ -68,10 +62,6 @@ Module Config
     Public NumIcoL As Integer
     Public NumIcoBottom As Integer
     Public TopBarSettings As Boolean
-    ''' <summary>
-    ''' WindowsBack and the two BmpSettings bitmaps have no initialiser, so they are Nothing until
-    ''' assigned.
-    ''' </summary>
     Public WindowsBack As Bitmap
 
     Public BmpSettings As Bitmap

@@ -1,9 +1,5 @@
 Partial Public Class Settings
     Inherits System.Windows.Forms.Form
-    ''' <summary>
-    ''' Assigning a new control to a WithEvents field detaches its Handles handlers from the old
-    ''' control and attaches them to the new one.
-    ''' </summary>
     Friend WithEvents chkFitScreenP As System.Windows.Forms.CheckBox
     Friend WithEvents lblLandscape As System.Windows.Forms.Label
     Friend WithEvents btnBackColor As System.Windows.Forms.Button
